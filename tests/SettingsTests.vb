@@ -10,5 +10,6 @@ Public Class SettingsTests
 
         Dim reloaded As New My.MySettings()
         Assert.Equal("test-calendar", reloaded.CalID)
+        Assert.Equal("America%2FToronto", reloaded.TZ)
     End Sub
 End Class
